@@ -1,7 +1,11 @@
 ''' <summary>
-''' Trial screen. Form4 fills Label_Fecha (now, refreshed by its Timer1) and Label_Caducidad (the
-''' expiry date).
+''' Trial screen: now (Form4's Timer1 keeps it fresh) and the stored expiry date.
 ''' </summary>
 Public Class Form5
+
+    Private Sub Form5_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Label_Fecha.Text = Date.Now
+        Label_Caducidad.Text = My.Settings.fechaCaducidad
+    End Sub
 
 End Class
