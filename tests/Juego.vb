@@ -30,7 +30,7 @@ Friend Module Juego
                 Catch ex As Exception
                     fallo = ex
                 Finally
-                    For Each f In Application.OpenForms.Cast(Of Form)().ToList()
+                    For Each f In Abiertos()
                         f.Dispose()
                     Next
                 End Try
