@@ -3,8 +3,7 @@ Imports System.Threading
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' Runs the program as its own start does, one test at a time, each on a UI thread of its own so
-''' that it gets fresh default forms (Form1, Form4, ...) and default settings.
+''' Runs the program as its own start does, one test at a time.
 ''' </summary>
 Friend Module Juego
 
@@ -20,12 +19,40 @@ Friend Module Juego
         End Get
     End Property
 
+    Private ReadOnly trabajos As New Concurrent.BlockingCollection(Of Action)()
+
+    ''' <summary>
+    ''' The program's one UI thread, as under Application.Run: every test body runs on it in turn.
+    ''' </summary>
+    Private ReadOnly hilo As Thread = Arrancar()
+
+    Private Function Arrancar() As Thread
+        Dim t As New Thread(
+            Sub()
+                For Each trabajo In trabajos.GetConsumingEnumerable()
+                    trabajo()
+                Next
+            End Sub) With {.IsBackground = True}
+        t.SetApartmentState(ApartmentState.STA)
+        t.Start()
+        Return t
+    End Function
+
+    ''' <summary>
+    ''' Runs a test body on the UI thread from the default settings, then closes every form and drops
+    ''' the default instances, so that the next test starts the program afresh.
+    ''' </summary>
     Friend Sub Jugar(cuerpo As Action)
         Dim fallo As Exception = Nothing
-        Dim hilo As New Thread(
+        Dim hecho As New ManualResetEventSlim()
+        trabajos.Add(
             Sub()
                 Try
-                    My.Settings.Reset()
+                    For Each p As Configuration.SettingsProperty In My.Settings.Properties
+                        My.Settings(p.Name) = If(p.DefaultValue Is Nothing, Activator.CreateInstance(p.PropertyType),
+                            ComponentModel.TypeDescriptor.GetConverter(p.PropertyType).ConvertFromInvariantString(CStr(p.DefaultValue)))
+                    Next
+                    My.Settings.Save()
                     cuerpo()
                 Catch ex As Exception
                     fallo = ex
@@ -33,11 +60,17 @@ Friend Module Juego
                     For Each f In Abiertos()
                         f.Dispose()
                     Next
+                    My.Forms.Form1 = Nothing
+                    My.Forms.Form2 = Nothing
+                    My.Forms.Form3 = Nothing
+                    My.Forms.Form4 = Nothing
+                    My.Forms.Form5 = Nothing
+                    My.Forms.Form_Reset = Nothing
+                    My.Forms.Form_Salir = Nothing
+                    hecho.Set()
                 End Try
             End Sub)
-        hilo.SetApartmentState(ApartmentState.STA)
-        hilo.Start()
-        hilo.Join()
+        hecho.Wait()
         If fallo IsNot Nothing Then Throw New Exception(fallo.Message, fallo)
     End Sub
 
