@@ -19,23 +19,22 @@ Friend Module Juego
         End Get
     End Property
 
-    Private ReadOnly trabajos As New Concurrent.BlockingCollection(Of Action)()
-
     ''' <summary>
-    ''' The program's one UI thread, as under Application.Run: every test body runs on it in turn.
+    ''' The test bodies, run in turn on the program's one UI thread, as under Application.Run.
     ''' </summary>
-    Private ReadOnly hilo As Thread = Arrancar()
+    Private ReadOnly trabajos As Concurrent.BlockingCollection(Of Action) = Arrancar()
 
-    Private Function Arrancar() As Thread
-        Dim t As New Thread(
+    Private Function Arrancar() As Concurrent.BlockingCollection(Of Action)
+        Dim cola As New Concurrent.BlockingCollection(Of Action)()
+        Dim hilo As New Thread(
             Sub()
-                For Each trabajo In trabajos.GetConsumingEnumerable()
+                For Each trabajo In cola.GetConsumingEnumerable()
                     trabajo()
                 Next
             End Sub) With {.IsBackground = True}
-        t.SetApartmentState(ApartmentState.STA)
-        t.Start()
-        Return t
+        hilo.SetApartmentState(ApartmentState.STA)
+        hilo.Start()
+        Return cola
     End Function
 
     ''' <summary>
