@@ -32,20 +32,9 @@ Public Class Form2
         Box_Config_Title.Text = My.Settings.Title
         Box_Config_Equipo1.Text = My.Settings.Equipo1_Name
         Box_Config_Equipo2.Text = My.Settings.Equipo2_Name
-        ' The round boxes are filled only if a round is already selected when the form loads;
-        ' otherwise they are blanked and locked until one is picked.
-        cargarRonda()
-    End Sub
 
-    ''' <summary>
-    ''' Fills the eleven round boxes from the stored settings of the round picked in the list. Both
-    ''' the load handler and the selection handler call it.
-    ''' </summary>
-    Private Sub cargarRonda()
-        ' List index n maps to the settings group Pregunta(n+1). Index 0 is "Ronda 1" and
-        ' Pregunta1, and index 19 is "Ronda 20" and Pregunta20. Adding, removing or reordering
-        ' list items in the designer means changing the matching branches here and in the round
-        ' save handler.
+        ' This chain of twenty branches mirrors the selection handler. Its round branches apply
+        ' only if a round is already selected when the form loads.
         If ListBox_Rondas.SelectedIndex = 0 Then
             Box_Config_Pregunta.Text = My.Settings.Pregunta1
             Box_Config_Rta1.Text = My.Settings.Pregunta1_Rta1
@@ -328,14 +317,16 @@ Public Class Form2
         Form4.Enabled = True
     End Sub
 
+
     ''' <summary>
     ''' Picking a round reloads every box from the stored settings. Text typed for the previous
     ''' round is discarded without warning unless its Guardar button was pressed first.
     ''' </summary>
     Private Sub ListBox_Rondas_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ListBox_Rondas.SelectedIndexChanged
         ' Turns the editors back on first, because the load path leaves them disabled while no
-        ' round is selected. A change back to -1 takes the Else branch of cargarRonda, which blanks
-        ' and disables them again.
+        ' round is selected. This runs on any selection change, including one back to -1, and
+        ' there is no Else below. In that case the boxes stay enabled and keep showing the last
+        ' round loaded.
         Box_Config_Pregunta.Enabled = True
         Box_Config_Rta1.Enabled = True
         Box_Config_Rta2.Enabled = True
@@ -349,7 +340,254 @@ Public Class Form2
         Box_Config_Rta5_Ptos.Enabled = True
         Btn_Config_Save_Rtas.Enabled = True
 
-        cargarRonda()
+        ' List index n maps to the settings group Pregunta(n+1). Index 0 is "Ronda 1" and
+        ' Pregunta1, and index 19 is "Ronda 20" and Pregunta20. Adding, removing or reordering
+        ' list items in the designer means changing the matching branches here, in the load
+        ' handler and in the round save handler.
+        If ListBox_Rondas.SelectedIndex = 0 Then
+            Box_Config_Pregunta.Text = My.Settings.Pregunta1
+            Box_Config_Rta1.Text = My.Settings.Pregunta1_Rta1
+            Box_Config_Rta2.Text = My.Settings.Pregunta1_Rta2
+            Box_Config_Rta3.Text = My.Settings.Pregunta1_Rta3
+            Box_Config_Rta4.Text = My.Settings.Pregunta1_Rta4
+            Box_Config_Rta5.Text = My.Settings.Pregunta1_Rta5
+            Box_Config_Rta1_Ptos.Text = My.Settings.Pregunta1_Rta1_Ptos
+            Box_Config_Rta2_Ptos.Text = My.Settings.Pregunta1_Rta2_Ptos
+            Box_Config_Rta3_Ptos.Text = My.Settings.Pregunta1_Rta3_Ptos
+            Box_Config_Rta4_Ptos.Text = My.Settings.Pregunta1_Rta4_Ptos
+            Box_Config_Rta5_Ptos.Text = My.Settings.Pregunta1_Rta5_Ptos
+        ElseIf ListBox_Rondas.SelectedIndex = 1 Then
+            Box_Config_Pregunta.Text = My.Settings.Pregunta2
+            Box_Config_Rta1.Text = My.Settings.Pregunta2_Rta1
+            Box_Config_Rta2.Text = My.Settings.Pregunta2_Rta2
+            Box_Config_Rta3.Text = My.Settings.Pregunta2_Rta3
+            Box_Config_Rta4.Text = My.Settings.Pregunta2_Rta4
+            Box_Config_Rta5.Text = My.Settings.Pregunta2_Rta5
+            Box_Config_Rta1_Ptos.Text = My.Settings.Pregunta2_Rta1_Ptos
+            Box_Config_Rta2_Ptos.Text = My.Settings.Pregunta2_Rta2_Ptos
+            Box_Config_Rta3_Ptos.Text = My.Settings.Pregunta2_Rta3_Ptos
+            Box_Config_Rta4_Ptos.Text = My.Settings.Pregunta2_Rta4_Ptos
+            Box_Config_Rta5_Ptos.Text = My.Settings.Pregunta2_Rta5_Ptos
+        ElseIf ListBox_Rondas.SelectedIndex = 2 Then
+            Box_Config_Pregunta.Text = My.Settings.Pregunta3
+            Box_Config_Rta1.Text = My.Settings.Pregunta3_Rta1
+            Box_Config_Rta2.Text = My.Settings.Pregunta3_Rta2
+            Box_Config_Rta3.Text = My.Settings.Pregunta3_Rta3
+            Box_Config_Rta4.Text = My.Settings.Pregunta3_Rta4
+            Box_Config_Rta5.Text = My.Settings.Pregunta3_Rta5
+            Box_Config_Rta1_Ptos.Text = My.Settings.Pregunta3_Rta1_Ptos
+            Box_Config_Rta2_Ptos.Text = My.Settings.Pregunta3_Rta2_Ptos
+            Box_Config_Rta3_Ptos.Text = My.Settings.Pregunta3_Rta3_Ptos
+            Box_Config_Rta4_Ptos.Text = My.Settings.Pregunta3_Rta4_Ptos
+            Box_Config_Rta5_Ptos.Text = My.Settings.Pregunta3_Rta5_Ptos
+        ElseIf ListBox_Rondas.SelectedIndex = 3 Then
+            Box_Config_Pregunta.Text = My.Settings.Pregunta4
+            Box_Config_Rta1.Text = My.Settings.Pregunta4_Rta1
+            Box_Config_Rta2.Text = My.Settings.Pregunta4_Rta2
+            Box_Config_Rta3.Text = My.Settings.Pregunta4_Rta3
+            Box_Config_Rta4.Text = My.Settings.Pregunta4_Rta4
+            Box_Config_Rta5.Text = My.Settings.Pregunta4_Rta5
+            Box_Config_Rta1_Ptos.Text = My.Settings.Pregunta4_Rta1_Ptos
+            Box_Config_Rta2_Ptos.Text = My.Settings.Pregunta4_Rta2_Ptos
+            Box_Config_Rta3_Ptos.Text = My.Settings.Pregunta4_Rta3_Ptos
+            Box_Config_Rta4_Ptos.Text = My.Settings.Pregunta4_Rta4_Ptos
+            Box_Config_Rta5_Ptos.Text = My.Settings.Pregunta4_Rta5_Ptos
+        ElseIf ListBox_Rondas.SelectedIndex = 4 Then
+            Box_Config_Pregunta.Text = My.Settings.Pregunta5
+            Box_Config_Rta1.Text = My.Settings.Pregunta5_Rta1
+            Box_Config_Rta2.Text = My.Settings.Pregunta5_Rta2
+            Box_Config_Rta3.Text = My.Settings.Pregunta5_Rta3
+            Box_Config_Rta4.Text = My.Settings.Pregunta5_Rta4
+            Box_Config_Rta5.Text = My.Settings.Pregunta5_Rta5
+            Box_Config_Rta1_Ptos.Text = My.Settings.Pregunta5_Rta1_Ptos
+            Box_Config_Rta2_Ptos.Text = My.Settings.Pregunta5_Rta2_Ptos
+            Box_Config_Rta3_Ptos.Text = My.Settings.Pregunta5_Rta3_Ptos
+            Box_Config_Rta4_Ptos.Text = My.Settings.Pregunta5_Rta4_Ptos
+            Box_Config_Rta5_Ptos.Text = My.Settings.Pregunta5_Rta5_Ptos
+        ElseIf ListBox_Rondas.SelectedIndex = 5 Then
+            Box_Config_Pregunta.Text = My.Settings.Pregunta6
+            Box_Config_Rta1.Text = My.Settings.Pregunta6_Rta1
+            Box_Config_Rta2.Text = My.Settings.Pregunta6_Rta2
+            Box_Config_Rta3.Text = My.Settings.Pregunta6_Rta3
+            Box_Config_Rta4.Text = My.Settings.Pregunta6_Rta4
+            Box_Config_Rta5.Text = My.Settings.Pregunta6_Rta5
+            Box_Config_Rta1_Ptos.Text = My.Settings.Pregunta6_Rta1_Ptos
+            Box_Config_Rta2_Ptos.Text = My.Settings.Pregunta6_Rta2_Ptos
+            Box_Config_Rta3_Ptos.Text = My.Settings.Pregunta6_Rta3_Ptos
+            Box_Config_Rta4_Ptos.Text = My.Settings.Pregunta6_Rta4_Ptos
+            Box_Config_Rta5_Ptos.Text = My.Settings.Pregunta6_Rta5_Ptos
+        ElseIf ListBox_Rondas.SelectedIndex = 6 Then
+            Box_Config_Pregunta.Text = My.Settings.Pregunta7
+            Box_Config_Rta1.Text = My.Settings.Pregunta7_Rta1
+            Box_Config_Rta2.Text = My.Settings.Pregunta7_Rta2
+            Box_Config_Rta3.Text = My.Settings.Pregunta7_Rta3
+            Box_Config_Rta4.Text = My.Settings.Pregunta7_Rta4
+            Box_Config_Rta5.Text = My.Settings.Pregunta7_Rta5
+            Box_Config_Rta1_Ptos.Text = My.Settings.Pregunta7_Rta1_Ptos
+            Box_Config_Rta2_Ptos.Text = My.Settings.Pregunta7_Rta2_Ptos
+            Box_Config_Rta3_Ptos.Text = My.Settings.Pregunta7_Rta3_Ptos
+            Box_Config_Rta4_Ptos.Text = My.Settings.Pregunta7_Rta4_Ptos
+            Box_Config_Rta5_Ptos.Text = My.Settings.Pregunta7_Rta5_Ptos
+        ElseIf ListBox_Rondas.SelectedIndex = 7 Then
+            Box_Config_Pregunta.Text = My.Settings.Pregunta8
+            Box_Config_Rta1.Text = My.Settings.Pregunta8_Rta1
+            Box_Config_Rta2.Text = My.Settings.Pregunta8_Rta2
+            Box_Config_Rta3.Text = My.Settings.Pregunta8_Rta3
+            Box_Config_Rta4.Text = My.Settings.Pregunta8_Rta4
+            Box_Config_Rta5.Text = My.Settings.Pregunta8_Rta5
+            Box_Config_Rta1_Ptos.Text = My.Settings.Pregunta8_Rta1_Ptos
+            Box_Config_Rta2_Ptos.Text = My.Settings.Pregunta8_Rta2_Ptos
+            Box_Config_Rta3_Ptos.Text = My.Settings.Pregunta8_Rta3_Ptos
+            Box_Config_Rta4_Ptos.Text = My.Settings.Pregunta8_Rta4_Ptos
+            Box_Config_Rta5_Ptos.Text = My.Settings.Pregunta8_Rta5_Ptos
+        ElseIf ListBox_Rondas.SelectedIndex = 8 Then
+            Box_Config_Pregunta.Text = My.Settings.Pregunta9
+            Box_Config_Rta1.Text = My.Settings.Pregunta9_Rta1
+            Box_Config_Rta2.Text = My.Settings.Pregunta9_Rta2
+            Box_Config_Rta3.Text = My.Settings.Pregunta9_Rta3
+            Box_Config_Rta4.Text = My.Settings.Pregunta9_Rta4
+            Box_Config_Rta5.Text = My.Settings.Pregunta9_Rta5
+            Box_Config_Rta1_Ptos.Text = My.Settings.Pregunta9_Rta1_Ptos
+            Box_Config_Rta2_Ptos.Text = My.Settings.Pregunta9_Rta2_Ptos
+            Box_Config_Rta3_Ptos.Text = My.Settings.Pregunta9_Rta3_Ptos
+            Box_Config_Rta4_Ptos.Text = My.Settings.Pregunta9_Rta4_Ptos
+            Box_Config_Rta5_Ptos.Text = My.Settings.Pregunta9_Rta5_Ptos
+        ElseIf ListBox_Rondas.SelectedIndex = 9 Then
+            Box_Config_Pregunta.Text = My.Settings.Pregunta10
+            Box_Config_Rta1.Text = My.Settings.Pregunta10_Rta1
+            Box_Config_Rta2.Text = My.Settings.Pregunta10_Rta2
+            Box_Config_Rta3.Text = My.Settings.Pregunta10_Rta3
+            Box_Config_Rta4.Text = My.Settings.Pregunta10_Rta4
+            Box_Config_Rta5.Text = My.Settings.Pregunta10_Rta5
+            Box_Config_Rta1_Ptos.Text = My.Settings.Pregunta10_Rta1_Ptos
+            Box_Config_Rta2_Ptos.Text = My.Settings.Pregunta10_Rta2_Ptos
+            Box_Config_Rta3_Ptos.Text = My.Settings.Pregunta10_Rta3_Ptos
+            Box_Config_Rta4_Ptos.Text = My.Settings.Pregunta10_Rta4_Ptos
+            Box_Config_Rta5_Ptos.Text = My.Settings.Pregunta10_Rta5_Ptos
+        ElseIf ListBox_Rondas.SelectedIndex = 10 Then
+            Box_Config_Pregunta.Text = My.Settings.Pregunta11
+            Box_Config_Rta1.Text = My.Settings.Pregunta11_Rta1
+            Box_Config_Rta2.Text = My.Settings.Pregunta11_Rta2
+            Box_Config_Rta3.Text = My.Settings.Pregunta11_Rta3
+            Box_Config_Rta4.Text = My.Settings.Pregunta11_Rta4
+            Box_Config_Rta5.Text = My.Settings.Pregunta11_Rta5
+            Box_Config_Rta1_Ptos.Text = My.Settings.Pregunta11_Rta1_Ptos
+            Box_Config_Rta2_Ptos.Text = My.Settings.Pregunta11_Rta2_Ptos
+            Box_Config_Rta3_Ptos.Text = My.Settings.Pregunta11_Rta3_Ptos
+            Box_Config_Rta4_Ptos.Text = My.Settings.Pregunta11_Rta4_Ptos
+            Box_Config_Rta5_Ptos.Text = My.Settings.Pregunta11_Rta5_Ptos
+        ElseIf ListBox_Rondas.SelectedIndex = 11 Then
+            Box_Config_Pregunta.Text = My.Settings.Pregunta12
+            Box_Config_Rta1.Text = My.Settings.Pregunta12_Rta1
+            Box_Config_Rta2.Text = My.Settings.Pregunta12_Rta2
+            Box_Config_Rta3.Text = My.Settings.Pregunta12_Rta3
+            Box_Config_Rta4.Text = My.Settings.Pregunta12_Rta4
+            Box_Config_Rta5.Text = My.Settings.Pregunta12_Rta5
+            Box_Config_Rta1_Ptos.Text = My.Settings.Pregunta12_Rta1_Ptos
+            Box_Config_Rta2_Ptos.Text = My.Settings.Pregunta12_Rta2_Ptos
+            Box_Config_Rta3_Ptos.Text = My.Settings.Pregunta12_Rta3_Ptos
+            Box_Config_Rta4_Ptos.Text = My.Settings.Pregunta12_Rta4_Ptos
+            Box_Config_Rta5_Ptos.Text = My.Settings.Pregunta12_Rta5_Ptos
+        ElseIf ListBox_Rondas.SelectedIndex = 12 Then
+            Box_Config_Pregunta.Text = My.Settings.Pregunta13
+            Box_Config_Rta1.Text = My.Settings.Pregunta13_Rta1
+            Box_Config_Rta2.Text = My.Settings.Pregunta13_Rta2
+            Box_Config_Rta3.Text = My.Settings.Pregunta13_Rta3
+            Box_Config_Rta4.Text = My.Settings.Pregunta13_Rta4
+            Box_Config_Rta5.Text = My.Settings.Pregunta13_Rta5
+            Box_Config_Rta1_Ptos.Text = My.Settings.Pregunta13_Rta1_Ptos
+            Box_Config_Rta2_Ptos.Text = My.Settings.Pregunta13_Rta2_Ptos
+            Box_Config_Rta3_Ptos.Text = My.Settings.Pregunta13_Rta3_Ptos
+            Box_Config_Rta4_Ptos.Text = My.Settings.Pregunta13_Rta4_Ptos
+            Box_Config_Rta5_Ptos.Text = My.Settings.Pregunta13_Rta5_Ptos
+        ElseIf ListBox_Rondas.SelectedIndex = 13 Then
+            Box_Config_Pregunta.Text = My.Settings.Pregunta14
+            Box_Config_Rta1.Text = My.Settings.Pregunta14_Rta1
+            Box_Config_Rta2.Text = My.Settings.Pregunta14_Rta2
+            Box_Config_Rta3.Text = My.Settings.Pregunta14_Rta3
+            Box_Config_Rta4.Text = My.Settings.Pregunta14_Rta4
+            Box_Config_Rta5.Text = My.Settings.Pregunta14_Rta5
+            Box_Config_Rta1_Ptos.Text = My.Settings.Pregunta14_Rta1_Ptos
+            Box_Config_Rta2_Ptos.Text = My.Settings.Pregunta14_Rta2_Ptos
+            Box_Config_Rta3_Ptos.Text = My.Settings.Pregunta14_Rta3_Ptos
+            Box_Config_Rta4_Ptos.Text = My.Settings.Pregunta14_Rta4_Ptos
+            Box_Config_Rta5_Ptos.Text = My.Settings.Pregunta14_Rta5_Ptos
+        ElseIf ListBox_Rondas.SelectedIndex = 14 Then
+            Box_Config_Pregunta.Text = My.Settings.Pregunta15
+            Box_Config_Rta1.Text = My.Settings.Pregunta15_Rta1
+            Box_Config_Rta2.Text = My.Settings.Pregunta15_Rta2
+            Box_Config_Rta3.Text = My.Settings.Pregunta15_Rta3
+            Box_Config_Rta4.Text = My.Settings.Pregunta15_Rta4
+            Box_Config_Rta5.Text = My.Settings.Pregunta15_Rta5
+            Box_Config_Rta1_Ptos.Text = My.Settings.Pregunta15_Rta1_Ptos
+            Box_Config_Rta2_Ptos.Text = My.Settings.Pregunta15_Rta2_Ptos
+            Box_Config_Rta3_Ptos.Text = My.Settings.Pregunta15_Rta3_Ptos
+            Box_Config_Rta4_Ptos.Text = My.Settings.Pregunta15_Rta4_Ptos
+            Box_Config_Rta5_Ptos.Text = My.Settings.Pregunta15_Rta5_Ptos
+        ElseIf ListBox_Rondas.SelectedIndex = 15 Then
+            Box_Config_Pregunta.Text = My.Settings.Pregunta16
+            Box_Config_Rta1.Text = My.Settings.Pregunta16_Rta1
+            Box_Config_Rta2.Text = My.Settings.Pregunta16_Rta2
+            Box_Config_Rta3.Text = My.Settings.Pregunta16_Rta3
+            Box_Config_Rta4.Text = My.Settings.Pregunta16_Rta4
+            Box_Config_Rta5.Text = My.Settings.Pregunta16_Rta5
+            Box_Config_Rta1_Ptos.Text = My.Settings.Pregunta16_Rta1_Ptos
+            Box_Config_Rta2_Ptos.Text = My.Settings.Pregunta16_Rta2_Ptos
+            Box_Config_Rta3_Ptos.Text = My.Settings.Pregunta16_Rta3_Ptos
+            Box_Config_Rta4_Ptos.Text = My.Settings.Pregunta16_Rta4_Ptos
+            Box_Config_Rta5_Ptos.Text = My.Settings.Pregunta16_Rta5_Ptos
+        ElseIf ListBox_Rondas.SelectedIndex = 16 Then
+            Box_Config_Pregunta.Text = My.Settings.Pregunta17
+            Box_Config_Rta1.Text = My.Settings.Pregunta17_Rta1
+            Box_Config_Rta2.Text = My.Settings.Pregunta17_Rta2
+            Box_Config_Rta3.Text = My.Settings.Pregunta17_Rta3
+            Box_Config_Rta4.Text = My.Settings.Pregunta17_Rta4
+            Box_Config_Rta5.Text = My.Settings.Pregunta17_Rta5
+            Box_Config_Rta1_Ptos.Text = My.Settings.Pregunta17_Rta1_Ptos
+            Box_Config_Rta2_Ptos.Text = My.Settings.Pregunta17_Rta2_Ptos
+            Box_Config_Rta3_Ptos.Text = My.Settings.Pregunta17_Rta3_Ptos
+            Box_Config_Rta4_Ptos.Text = My.Settings.Pregunta17_Rta4_Ptos
+            Box_Config_Rta5_Ptos.Text = My.Settings.Pregunta17_Rta5_Ptos
+        ElseIf ListBox_Rondas.SelectedIndex = 17 Then
+            Box_Config_Pregunta.Text = My.Settings.Pregunta18
+            Box_Config_Rta1.Text = My.Settings.Pregunta18_Rta1
+            Box_Config_Rta2.Text = My.Settings.Pregunta18_Rta2
+            Box_Config_Rta3.Text = My.Settings.Pregunta18_Rta3
+            Box_Config_Rta4.Text = My.Settings.Pregunta18_Rta4
+            Box_Config_Rta5.Text = My.Settings.Pregunta18_Rta5
+            Box_Config_Rta1_Ptos.Text = My.Settings.Pregunta18_Rta1_Ptos
+            Box_Config_Rta2_Ptos.Text = My.Settings.Pregunta18_Rta2_Ptos
+            Box_Config_Rta3_Ptos.Text = My.Settings.Pregunta18_Rta3_Ptos
+            Box_Config_Rta4_Ptos.Text = My.Settings.Pregunta18_Rta4_Ptos
+            Box_Config_Rta5_Ptos.Text = My.Settings.Pregunta18_Rta5_Ptos
+        ElseIf ListBox_Rondas.SelectedIndex = 18 Then
+            Box_Config_Pregunta.Text = My.Settings.Pregunta19
+            Box_Config_Rta1.Text = My.Settings.Pregunta19_Rta1
+            Box_Config_Rta2.Text = My.Settings.Pregunta19_Rta2
+            Box_Config_Rta3.Text = My.Settings.Pregunta19_Rta3
+            Box_Config_Rta4.Text = My.Settings.Pregunta19_Rta4
+            Box_Config_Rta5.Text = My.Settings.Pregunta19_Rta5
+            Box_Config_Rta1_Ptos.Text = My.Settings.Pregunta19_Rta1_Ptos
+            Box_Config_Rta2_Ptos.Text = My.Settings.Pregunta19_Rta2_Ptos
+            Box_Config_Rta3_Ptos.Text = My.Settings.Pregunta19_Rta3_Ptos
+            Box_Config_Rta4_Ptos.Text = My.Settings.Pregunta19_Rta4_Ptos
+            Box_Config_Rta5_Ptos.Text = My.Settings.Pregunta19_Rta5_Ptos
+        ElseIf ListBox_Rondas.SelectedIndex = 19 Then
+            Box_Config_Pregunta.Text = My.Settings.Pregunta20
+            Box_Config_Rta1.Text = My.Settings.Pregunta20_Rta1
+            Box_Config_Rta2.Text = My.Settings.Pregunta20_Rta2
+            Box_Config_Rta3.Text = My.Settings.Pregunta20_Rta3
+            Box_Config_Rta4.Text = My.Settings.Pregunta20_Rta4
+            Box_Config_Rta5.Text = My.Settings.Pregunta20_Rta5
+            Box_Config_Rta1_Ptos.Text = My.Settings.Pregunta20_Rta1_Ptos
+            Box_Config_Rta2_Ptos.Text = My.Settings.Pregunta20_Rta2_Ptos
+            Box_Config_Rta3_Ptos.Text = My.Settings.Pregunta20_Rta3_Ptos
+            Box_Config_Rta4_Ptos.Text = My.Settings.Pregunta20_Rta4_Ptos
+            Box_Config_Rta5_Ptos.Text = My.Settings.Pregunta20_Rta5_Ptos
+        End If
+
+
+
     End Sub
 
     ''' <summary>
