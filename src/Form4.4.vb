@@ -219,9 +219,11 @@ Partial Public Class Form4
             End If
         End If
         ' In steal mode, once the round's points have been given out, later reveals only blank the
-        ' pot on the board and play the other sound. A board pot of "0" then fails the payout
+        ' pot, saved and shown, and play the other sound. A board pot of "0" then fails the payout
         ' tests below, so no team is paid twice.
         If My.Settings.Puntos_Asignados > 0 And My.Settings.Robo = 2 Then
+            My.Settings.Total_Head = 0
+            My.Settings.Save()
             Form1.Box_Head.Text = "0"
             My.Computer.Audio.Play(My.Resources.respuesta_wawawa, AudioPlayMode.Background)
         Else

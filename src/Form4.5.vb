@@ -166,9 +166,11 @@ Partial Public Class Form4
             Form1.Box_Head.Text = My.Settings.Total_Head
         End If
         ' Once points have been given out this round and Robo = 2, the pot display is blanked to
-        ' "0" and the wrong-answer sound plays. Only the text box is cleared; Total_Head keeps the
-        ' sum saved above.
+        ' "0" and the wrong-answer sound plays. The saved Total_Head is cleared with it, so the
+        ' stored pot matches the board.
         If My.Settings.Puntos_Asignados > 0 And My.Settings.Robo = 2 Then
+            My.Settings.Total_Head = 0
+            My.Settings.Save()
             Form1.Box_Head.Text = "0"
             My.Computer.Audio.Play(My.Resources.respuesta_wawawa, AudioPlayMode.Background)
         Else

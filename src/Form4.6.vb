@@ -171,6 +171,8 @@ Partial Public Class Form4
 		' Once a pot has been assigned during a steal, this reveal only clears the pot display and
 		' plays the wrong-answer sound. Otherwise the team buttons are enabled again.
 		If My.Settings.Puntos_Asignados > 0 And My.Settings.Robo = 2 Then
+			My.Settings.Total_Head = 0
+			My.Settings.Save()
 			Form1.Box_Head.Text = "0"
 			My.Computer.Audio.Play((My.Resources.respuesta_wawawa), AudioPlayMode.Background)
 		Else

@@ -230,6 +230,8 @@ Partial Public Class Form4
         ' out, a further reveal clears the round total and plays the other sound instead of
         ' re-enabling the team buttons.
         If My.Settings.Puntos_Asignados > 0 And My.Settings.Robo = 2 Then
+            My.Settings.Total_Head = 0
+            My.Settings.Save()
             Form1.Box_Head.Text = "0"
             My.Computer.Audio.Play(My.Resources.respuesta_wawawa, AudioPlayMode.Background) 'Play wav in background mode
         Else

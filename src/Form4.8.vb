@@ -150,9 +150,10 @@ Partial Public Class Form4
         ' reveal after a payout must not build a new pot.
         If My.Settings.Puntos_Asignados > 0 And My.Settings.Robo = 2 Then 'ANALIZA SI YA SE HA ROBADO EN ESTA RONDA
 
-            ' Only the board text is set to zero, and the saved Total_Head keeps the sum written
-            ' above. A board reading of zero also keeps the payout branches below from paying
+            ' The saved Total_Head and the board text are both set to zero, so the sum written above
+            ' is not kept. A board reading of zero also keeps the payout branches below from paying
             ' again.
+            My.Settings.Total_Head = 0 : My.Settings.Save()
             Form1.Box_Head.Text = "0"
             My.Computer.Audio.Play(My.Resources.respuesta_wawawa, AudioPlayMode.Background)
 

@@ -125,7 +125,7 @@ Public Class Form_Reset
             Form1.Box_Opc3_Value.Text = ""
             Form1.Box_Opc4_Value.Text = ""
             Form1.Box_Opc5_Value.Text = ""
-            Form4.Btn_Back.Enabled = True
+            Form4.Btn_Back.Enabled = False
             My.Settings.Total_Errores = 0
             ' Background mode returns at once, so the round timer starts while the intro sound is
             ' still playing.

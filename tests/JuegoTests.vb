@@ -37,6 +37,7 @@ Public Class JuegoTests
                   Assert.Equal({0, 0}, {My.Settings.Total_Left, My.Settings.Total_Right})
                   Assert.Equal({"0", "0"}, {Tablero.Box_Left.Text, Tablero.Box_Right.Text})
                   Assert.Equal(My.Settings.Pregunta1, Controles.Label_Pregunta.Text)
+                  Assert.False(Controles.Btn_Back.Enabled)
                   Assert.DoesNotContain(Abiertos(), Function(f) TypeOf f Is Form_Reset)
               End Sub)
     End Sub
