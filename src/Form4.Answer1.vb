@@ -66,7 +66,6 @@ Partial Public Class Form4
                         Form1.Box_Opc1.Text = My.Settings.Pregunta4_Rta1
                         Suma = Val(Form1.Box_Head.Text) + Val(My.Settings.Pregunta4_Rta1_Ptos)
                         My.Settings.Total_Head = Suma
-                        My.Settings.Total_Head = Suma
                         My.Settings.Save()
                         Form1.Box_Head.Text = My.Settings.Total_Head
                         Form1.Box_Opc1_Value.Text = My.Settings.Pregunta4_Rta1_Ptos
